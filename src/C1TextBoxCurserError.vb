@@ -1,0 +1,15 @@
+Public Class C1TextBoxCurserError
+
+    Private Sub C1TextBoxCurserError_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        txtItemNo.RightToLeft = Windows.Forms.RightToLeft.Yes
+        txtItemNo.Focus()
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        Dim x As New Font("Tahoma", 10, FontStyle.Regular)
+        ' Setting the font from code is the trigger the on-screen steps describe.
+        Me.txtItemNo.Font = x
+        ' Clicking the button took focus; return it so the caret shows.
+        txtItemNo.Focus()
+    End Sub
+End Class
