@@ -6,9 +6,8 @@ Public Class C1TextBoxCurserError
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        Dim x As New Font("Tahoma", 10, FontStyle.Regular)
         ' Setting the font from code is the trigger the on-screen steps describe.
-        Me.txtItemNo.Font = x
+        Me.txtItemNo.Font = New Font("Tahoma", 10, FontStyle.Regular)
         ' Clicking the button took focus; return it so the caret shows.
         txtItemNo.Focus()
     End Sub
